@@ -1,0 +1,120 @@
+Imports System.Threading
+Public Class AddingFiles
+    Private Const CS_DROPSHADOW As Integer = &H20000
+    Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
+        Get
+            Dim cp As System.Windows.Forms.CreateParams = MyBase.CreateParams
+            cp.ClassStyle = cp.ClassStyle Or CS_DROPSHADOW
+            Return cp
+        End Get
+    End Property
+
+    Private FilesToAdd As List(Of String)
+    Private MyParent As frmMain
+    Public Sub New(ByVal files As List(Of String), ByVal mypar As frmMain)
+
+        ' AddFiles runs on a worker thread and sets labels and the parent grid directly, so
+        ' cross-thread checks are turned off for all controls.
+        CheckForIllegalCrossThreadCalls = False
+        Me.FilesToAdd = files
+        Me.MyParent = mypar
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        lblTitle.Text = "Adding Files"
+        lblText.Text = "Please wait...."
+
+    End Sub
+    Private IsCanceled As Boolean = False
+    Private IsAdding As Boolean = False
+    Dim t As Thread
+    Public Sub StartAdding()
+        t = New Thread(AddressOf Me.AddFiles)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+    Private Sub AddFiles()
+        ' These four changes are undone both in the cancel branch and after the loop; keep the two
+        ' in step.
+        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.None
+        Me.MyParent.grdFiles.SuspendLayout()
+        Me.MyParent.grdFiles.Enabled = False
+        Me.MyParent.dsFiles.SuspendBindingNotifications()
+        Dim cnt As Integer = FilesToAdd.Count
+        If cnt >= 100 Then
+            lblText.Text = "Please wait..."
+        Else
+            lblTitle.Text = "Adding File"
+        End If
+        Dim cnt2 As Integer
+        Dim cnt3 As Integer
+        Dim pct As Integer = 0
+        Dim lastpct As Integer
+        lastpct = 0
+        For cnt2 = 0 To cnt - 1
+            If IsCanceled Then
+                Me.MyParent.grdFiles.ResumeLayout()
+                Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
+                Me.MyParent.grdFiles.Enabled = True
+                Me.MyParent.dsFiles.ResumeBindingNotifications()
+                Me.Close()
+            End If
+            Try
+                If cnt < 100 Then
+                    lblCount.Text = cnt2 + 1 & " of " & cnt
+                    lblText.Text = FilesToAdd(cnt2)
+                Else
+                    ' VB "/" divides as Double, then rounds into Integer: 200 files at index 10
+                    ' gives 5.
+                    pct = (cnt2 / cnt) * 100
+                    ' Redraw only per 5-point step or at 100.
+                    If pct = 100 OrElse pct >= lastpct + 5 Then
+                        lblCount.Text = pct & "%"
+                        lastpct = pct
+                    End If
+                End If
+            Catch ex As Exception
+                MsgBox("bad error: " & ex.Message)
+            End Try
+            Me.MyParent.AddFile(FilesToAdd(cnt2))
+        Next
+        IsCanceled = True
+        btnCancel.Enabled = False
+        cnt3 = 0
+        ' Pumps messages about 150 times with 2 ms sleeps, at least 300 ms, before the grid
+        ' resumes.
+        While cnt3 <> 150
+            cnt3 = cnt3 + 1
+            Application.DoEvents()
+            System.Threading.Thread.Sleep(2)
+            Application.DoEvents()
+        End While
+        Me.MyParent.grdFiles.ResumeLayout()
+        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
+        Me.MyParent.grdFiles.Enabled = True
+        Me.MyParent.dsFiles.ResumeBindingNotifications()
+        Me.Close()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        IsCanceled = True
+    End Sub
+
+    Private Sub AddingFiles_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' Activated fires on every refocus; this flag starts the thread only once.
+        If IsAdding = False Then
+            IsAdding = True
+            StartAdding()
+        End If
+    End Sub
+
+    Private Sub AddingFiles_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            ' If the form closes before activating, t is Nothing and the exception is swallowed.
+            t.Abort()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class
