@@ -1,5 +1,6 @@
 Imports Infragistics.Win.UltraWinToolTip
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class StepBar
     Inherits System.Windows.Forms.UserControl
 

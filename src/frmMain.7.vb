@@ -64,14 +64,6 @@ Partial Public Class frmMain
         Next
     End Sub
     ''' <summary>
-    ''' Holds the information contained in each step.
-    ''' </summary>
-    ''' <remarks></remarks>
-    Private Structure StepInformation
-        Dim Title As String
-        Dim Description As String
-    End Structure
-    ''' <summary>
     ''' Shows the About screen
     ''' </summary>
     ''' <param name="sender"></param>

@@ -63,22 +63,6 @@ Partial Public Class frmMain
     Friend WithEvents lblTrialAdd As System.Windows.Forms.Label
 
 #Region "Member Variables"
-    Private CurrentStep As Integer
-    ''' <summary>
-    ''' The tag fields are Strings, so the bit rate is held as text rather than a number. Every one
-    ''' of them is Nothing, not an empty string, until it is set.
-    ''' </summary>
-    Private BitRate As String
-    Private Genre As String
-    Private Album As String
-    Private TrackNumber As String
-    Private Artist As String
-    Private Year As String
-    ''' <summary>
-    ''' This starts as False.
-    ''' </summary>
-    Private CanClose As Boolean
-    Private IsLoaded As Boolean
     Private val As ProductRegistration.Validator
     ''' <summary>
     ''' Size is a structure, so this starts as a 0 by 0 size rather than Nothing.
@@ -91,10 +75,10 @@ Partial Public Class frmMain
     Private IsPaused, IsStopped, IsComplete As Boolean
     Private LogFilePath As String
     ''' <summary>
-    ''' The list is declared without New, so it is Nothing until an instance is assigned. Calling
-    ''' Add or Count before then throws a NullReferenceException.
+    ''' The files found by the last Add Folder. It starts as an empty list, so AddFolder can clear it
+    ''' on its first use.
     ''' </summary>
-    Private FilesToAdd As List(Of String)
+    Private FilesToAdd As New List(Of String)
 #End Region
 
 End Class
