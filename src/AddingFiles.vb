@@ -101,8 +101,9 @@ Public Class AddingFiles
         IsCanceled = True
     End Sub
 
-    Private Sub AddingFiles_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Activated fires on every refocus; this flag starts the thread only once.
+    Private Sub AddingFiles_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
+        ' Activated fires on every refocus, and Shown also comes where no window manager activates
+        ' the dialog; this flag starts the thread only once.
         If IsAdding = False Then
             IsAdding = True
             StartAdding()

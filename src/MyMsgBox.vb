@@ -201,7 +201,7 @@ Public Class MyMsgBox
         Me.Opacity = 1
     End Sub
 
-    Private Sub MyMsgBox_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MyMsgBox_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim button As Infragistics.Win.Misc.UltraButton = DirectCast(Me.AcceptButton, Infragistics.Win.Misc.UltraButton)
         button.Focus()
     End Sub

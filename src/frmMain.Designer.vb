@@ -526,7 +526,7 @@ Partial Class frmMain
         Me.lblDirExample.Font = New System.Drawing.Font("Verdana", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblDirExample.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(103, Byte), Integer), CType(CType(113, Byte), Integer))
         Me.lblDirExample.Location = New System.Drawing.Point(130, 77)
-        Me.lblDirExample.MaximumSize = New System.Drawing.Size(525, 13)
+        Me.lblDirExample.MaximumSize = New System.Drawing.Size(525, 17)
         Me.lblDirExample.Name = "lblDirExample"
         Me.lblDirExample.Size = New System.Drawing.Size(440, 13)
         Me.lblDirExample.TabIndex = 28
@@ -692,7 +692,7 @@ Partial Class frmMain
         Me.lblExample.Font = New System.Drawing.Font("Verdana", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblExample.ForeColor = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(103, Byte), Integer), CType(CType(113, Byte), Integer))
         Me.lblExample.Location = New System.Drawing.Point(171, 43)
-        Me.lblExample.MaximumSize = New System.Drawing.Size(525, 13)
+        Me.lblExample.MaximumSize = New System.Drawing.Size(525, 17)
         Me.lblExample.Name = "lblExample"
         Me.lblExample.Size = New System.Drawing.Size(287, 13)
         Me.lblExample.TabIndex = 18
