@@ -497,6 +497,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Friend WithEvents View As New DataGridView
         Private WithEvents source As UltraDataSource
+        Private WithEvents table As DataTable
         Private ReadOnly states As New Dictionary(Of DataRow, Dictionary(Of String, CellState))
         Private ReadOnly initialized As New HashSet(Of DataRow)
         Private writing As Boolean
@@ -536,6 +537,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(ByVal value As Object)
                 source = CType(value, UltraDataSource)
+                table = source.Table
                 View.DataSource = source.Binding
             End Set
         End Property
@@ -634,6 +636,11 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub source_BindingResumed(ByVal sender As Object, ByVal e As EventArgs) Handles source.BindingResumed
             OnUiThread(Sub() source.Binding.ResetBindings(False))
+        End Sub
+
+        ''' <summary>The view lets go of its current cell while the rows still exist.</summary>
+        Private Sub table_RowsLeaving(ByVal sender As Object, ByVal e As EventArgs) Handles table.TableClearing, table.RowDeleting
+            If Not InvokeRequired Then View.CurrentCell = Nothing
         End Sub
 
         Private Sub View_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles View.DataBindingComplete
