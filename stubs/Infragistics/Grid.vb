@@ -515,7 +515,7 @@ Namespace Infragistics.Win.UltraWinGrid
             View.AllowUserToDeleteRows = False
             View.RowHeadersVisible = False
             View.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            View.EditMode = DataGridViewEditMode.EditOnEnter
+            View.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
             View.BackgroundColor = Color.White
             Controls.Add(View)
         End Sub
@@ -605,6 +605,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Sorts the shown rows by the sorted columns of the band.</summary>
         Friend Sub ApplySort()
             If source Is Nothing OrElse DisplayLayout.Bands.Count = 0 Then Return
+            View.EndEdit()
             source.Table.DefaultView.Sort = String.Join(", ", DisplayLayout.Bands(0).SortedColumns.Select(
                 Function(column) "[" & column.Key & "]" & If(column.SortIndicator = SortIndicator.Descending, " DESC", " ASC")))
             View.Invalidate()
@@ -621,6 +622,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Shows the data source's rows anew; each row is initialized again.</summary>
         Public Sub DataBind()
             If source Is Nothing Then Return
+            View.EndEdit()
             source.Binding.ResetBindings(False)
             states.Clear()
             initialized.Clear()
@@ -675,7 +677,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub View_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles View.CurrentCellDirtyStateChanged
             ' A check box is committed as soon as it is clicked.
-            If TypeOf View.CurrentCell Is DataGridViewCheckBoxCell AndAlso View.IsCurrentCellDirty Then View.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If TypeOf View.CurrentCell Is DataGridViewCheckBoxCell AndAlso View.IsCurrentCellDirty Then View.EndEdit()
         End Sub
 
         Private Sub View_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles View.CellFormatting
