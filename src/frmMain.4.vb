@@ -131,10 +131,11 @@ Partial Public Class frmMain
             End Try
 
             Try
-                If IsPaused Then
+                ' A pause holds the run here until Resume, or until Stop ends it.
+                While IsPaused AndAlso Not IsStopped
                     Threading.Thread.Sleep(10)
                     Application.DoEvents()
-                End If
+                End While
                 ' Stopping jumps past the loop, but the completion message, button reset and log
                 ' footer below still run.
                 If IsStopped Then GoTo _EXIT

@@ -264,8 +264,9 @@ Public Class frmRegistration
     End Sub
 
     Private Sub lblPurchase_Click(sender As Object, e As EventArgs) Handles lblPurchase.Click
-        ' Opens the purchase URL with the shell's default handler.
-        Process.Start(_purchaseURL)
+        ' Opens the purchase URL with the desktop's default handler; Mono on Linux no longer opens a
+        ' URL given to Process.Start by itself, so xdg-open is asked to.
+        Process.Start("xdg-open", _purchaseURL)
     End Sub
 
     ''' <summary>

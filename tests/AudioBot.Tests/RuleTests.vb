@@ -151,6 +151,25 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub PauseHoldsTheRunUntilResume()
+        Run(Sub()
+                Dim source As String = NewFolder()
+                Dim main = MainWithFormats(NewFolder())
+                main.btnNext.PerformClick()
+                main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
+                main.btnNext.PerformClick()
+                CallPrivate(main, "btnPause_Click", main.btnPause, EventArgs.Empty)
+                main.btnNext.PerformClick()
+                Assert.False(WaitFor(Function() Not IO.File.Exists(Path.Combine(source, "a.mp3")), 1))
+                Assert.Equal("RESUME", main.btnPause.Text)
+                Answer(Click("OK"))
+                main.btnPause.PerformClick()
+                Assert.True(WaitFor(Function() main.btnCancel.Text = "Finish"))
+                Assert.False(IO.File.Exists(Path.Combine(source, "a.mp3")))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ValueListsHoldEachArtistAlbumAndGenreOnce()
         Run(Sub()
                 Dim main = MainWithFormats("/music")
