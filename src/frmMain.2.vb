@@ -129,8 +129,8 @@ Partial Public Class frmMain
         grdFiles.DisplayLayout.Bands(0).Columns("TrackNumber").PerformAutoResize()
     End Sub
     Private Sub LoadSettings()
-        ' A saved size is used only if it is at least the minimum size, so an unset (0 x 0)
-        ' setting keeps the designer size.
+        ' A saved size is used only if it is at least the minimum size. An unset setting holds
+        ' its default, the designer size.
         If My.Settings.HeightWidth.Height >= Me.MinimumSize.Height Then
             Me.Height = My.Settings.HeightWidth.Height
         End If
