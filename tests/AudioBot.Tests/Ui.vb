@@ -12,6 +12,7 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly timers As New List(Of Windows.Forms.Timer)
+    Private stuck As Boolean
     ''' <summary>A folder of its own for each run: settings, the trial INI file and the music files.</summary>
     Public ReadOnly Sandbox As String = StartUiThread()
 
@@ -32,6 +33,7 @@ Public Module Ui
 
     ''' <summary>Runs the body on the UI thread, then disposes every form it left open.</summary>
     Public Sub Run(ByVal body As Action)
+        If stuck Then Throw New InvalidOperationException("An earlier test left the UI thread waiting.")
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim done As New ManualResetEventSlim
         work.Add(Sub()
@@ -48,7 +50,10 @@ Public Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The test did not finish.")
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then
+            stuck = True
+            Throw New TimeoutException("The test did not finish.")
+        End If
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
@@ -71,7 +76,8 @@ Public Module Ui
                    Dim button As Button = Controls(form).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Enabled AndAlso b.Text = text)
                    If button Is Nothing Then Return False
                    If seen IsNot Nothing Then seen.Add(form.Text)
-                   button.PerformClick()
+                   ' A dialog that a worker thread shows is clicked on that thread, which also wakes its message loop.
+                   If button.InvokeRequired Then button.BeginInvoke(New Action(AddressOf button.PerformClick)) Else button.PerformClick()
                    Return True
                End Function
     End Function
