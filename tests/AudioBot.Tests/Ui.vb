@@ -115,10 +115,6 @@ Public Module Ui
         End Try
     End Function
 
-    Public Function GetPrivate(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
-    End Function
-
     ''' <summary>A new empty folder in the sandbox.</summary>
     Public Function NewFolder() As String
         Dim folder As String = Path.Combine(Sandbox, Guid.NewGuid().ToString("N"))
