@@ -170,6 +170,25 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub StopAsksAndEndsAPausedRun()
+        Run(Sub()
+                Dim source As String = NewFolder()
+                Dim main = MainWithFormats(NewFolder())
+                main.btnNext.PerformClick()
+                main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
+                main.btnNext.PerformClick()
+                CallPrivate(main, "btnPause_Click", main.btnPause, EventArgs.Empty)
+                main.btnNext.PerformClick()
+                Dim seen As New List(Of String)
+                Answer(Click("Yes", seen), Click("OK", seen))
+                main.btnStop.PerformClick()
+                Assert.True(WaitFor(Function() main.btnCancel.Text = "Finish"))
+                Assert.True(IO.File.Exists(Path.Combine(source, "a.mp3")))
+                Assert.Equal({"STOP RENAME AND ORGANIZING - AudioBot", "SUCCESSFULLY COMPLETED - AudioBot"}, seen)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ValueListsHoldEachArtistAlbumAndGenreOnce()
         Run(Sub()
                 Dim main = MainWithFormats("/music")
