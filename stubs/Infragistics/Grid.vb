@@ -501,6 +501,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly states As New Dictionary(Of DataRow, Dictionary(Of String, CellState))
         Private ReadOnly initialized As New HashSet(Of DataRow)
         Private writing As Boolean
+        ''' <summary>A user's edit whose AfterCellUpdate has not been raised yet.</summary>
+        Private edited As UltraGridCell
 
         Public Event InitializeRow As EventHandler(Of InitializeRowEventArgs)
         Public Event BeforeCellActivate As EventHandler(Of CancelableCellEventArgs)
@@ -632,8 +634,15 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>Commits an edit in progress to the data source.</summary>
         Public Sub UpdateData()
-            If View.IsCurrentCellInEditMode AndAlso Not View.IsCurrentCellDirty Then View.EndEdit()
+            If View.IsCurrentCellInEditMode Then View.EndEdit()
             If source IsNot Nothing Then source.Binding.EndEdit()
+            RaiseEdited()
+        End Sub
+
+        Private Sub RaiseEdited()
+            Dim cell As UltraGridCell = edited
+            edited = Nothing
+            If cell IsNot Nothing Then RaiseEvent AfterCellUpdate(Me, New CellEventArgs(cell))
         End Sub
 
         Private Sub source_BindingResumed(ByVal sender As Object, ByVal e As EventArgs) Handles source.BindingResumed
@@ -670,9 +679,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub View_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles View.CellValueChanged
             If writing OrElse e.RowIndex < 0 Then Return
-            Dim cell As New UltraGridCell(RowAt(e.RowIndex), BandColumn(e.ColumnIndex))
-            ' Raised once the view has finished committing the edit.
-            BeginInvoke(New Action(Sub() RaiseEvent AfterCellUpdate(Me, New CellEventArgs(cell))))
+            edited = New UltraGridCell(RowAt(e.RowIndex), BandColumn(e.ColumnIndex))
+            ' Raised once the view has finished committing the edit, or at once by UpdateData.
+            BeginInvoke(New Action(AddressOf RaiseEdited))
         End Sub
 
         Private Sub View_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles View.CurrentCellDirtyStateChanged
