@@ -13,13 +13,15 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly timers As New List(Of Windows.Forms.Timer)
     Private stuck As Boolean
-    ''' <summary>A folder of its own for each run: settings, the trial INI file and the music files.</summary>
+    ''' <summary>A folder of its own for each run: settings, the trial INI file, the Music folder and the music files.</summary>
     Public ReadOnly Sandbox As String = StartUiThread()
 
     Private Function StartUiThread() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "AudioBotTests-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(folder, "config"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(folder, "data"))
+        ' The default target folder (the user's Music folder) is one of the sandbox's, and it exists.
+        Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Directory.CreateDirectory(Path.Combine(folder, "Music")).FullName)
         Dim t As New Thread(Sub()
                                 For Each action In work.GetConsumingEnumerable()
                                     action()
