@@ -13,9 +13,6 @@ Public Class AddingFiles
     Private MyParent As frmMain
     Public Sub New(ByVal files As List(Of String), ByVal mypar As frmMain)
 
-        ' AddFiles runs on a worker thread and sets labels and the parent grid directly, so
-        ' cross-thread checks are turned off for all controls.
-        CheckForIllegalCrossThreadCalls = False
         Me.FilesToAdd = files
         Me.MyParent = mypar
         ' This call is required by the designer.
@@ -35,17 +32,21 @@ Public Class AddingFiles
         t.Start()
     End Sub
     Private Sub AddFiles()
+        ' This runs on a worker thread, so the labels, the parent grid and the rows are changed on
+        ' the UI thread through Invoke.
         ' These four changes are undone both in the cancel branch and after the loop; keep the two
         ' in step.
-        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.None
-        Me.MyParent.grdFiles.SuspendLayout()
-        Me.MyParent.grdFiles.Enabled = False
-        Me.MyParent.dsFiles.SuspendBindingNotifications()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.None
+                                        Me.MyParent.grdFiles.SuspendLayout()
+                                        Me.MyParent.grdFiles.Enabled = False
+                                        Me.MyParent.dsFiles.SuspendBindingNotifications()
+                                    End Sub))
         Dim cnt As Integer = FilesToAdd.Count
         If cnt >= 100 Then
-            lblText.Text = "Please wait..."
+            Me.Invoke(New MethodInvoker(Sub() lblText.Text = "Please wait..."))
         Else
-            lblTitle.Text = "Adding File"
+            Me.Invoke(New MethodInvoker(Sub() lblTitle.Text = "Adding File"))
         End If
         Dim cnt2 As Integer
         Dim cnt3 As Integer
@@ -54,33 +55,35 @@ Public Class AddingFiles
         lastpct = 0
         For cnt2 = 0 To cnt - 1
             If IsCanceled Then
-                Me.MyParent.grdFiles.ResumeLayout()
-                Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
-                Me.MyParent.grdFiles.Enabled = True
-                Me.MyParent.dsFiles.ResumeBindingNotifications()
-                Me.Close()
+                Me.Invoke(New MethodInvoker(Sub()
+                                                Me.MyParent.grdFiles.ResumeLayout()
+                                                Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
+                                                Me.MyParent.grdFiles.Enabled = True
+                                                Me.MyParent.dsFiles.ResumeBindingNotifications()
+                                                Me.Close()
+                                            End Sub))
             End If
             Try
                 If cnt < 100 Then
-                    lblCount.Text = cnt2 + 1 & " of " & cnt
-                    lblText.Text = FilesToAdd(cnt2)
+                    Me.Invoke(New MethodInvoker(Sub() lblCount.Text = cnt2 + 1 & " of " & cnt))
+                    Me.Invoke(New MethodInvoker(Sub() lblText.Text = FilesToAdd(cnt2)))
                 Else
                     ' VB "/" divides as Double, then rounds into Integer: 200 files at index 10
                     ' gives 5.
                     pct = (cnt2 / cnt) * 100
                     ' Redraw only per 5-point step or at 100.
                     If pct = 100 OrElse pct >= lastpct + 5 Then
-                        lblCount.Text = pct & "%"
+                        Me.Invoke(New MethodInvoker(Sub() lblCount.Text = pct & "%"))
                         lastpct = pct
                     End If
                 End If
             Catch ex As Exception
                 MsgBox("bad error: " & ex.Message)
             End Try
-            Me.MyParent.AddFile(FilesToAdd(cnt2))
+            Me.Invoke(New Action(Of String)(AddressOf Me.MyParent.AddFile), FilesToAdd(cnt2))
         Next
         IsCanceled = True
-        btnCancel.Enabled = False
+        Me.Invoke(New MethodInvoker(Sub() btnCancel.Enabled = False))
         cnt3 = 0
         ' Pumps messages about 150 times with 2 ms sleeps, at least 300 ms, before the grid
         ' resumes.
@@ -90,11 +93,13 @@ Public Class AddingFiles
             System.Threading.Thread.Sleep(2)
             Application.DoEvents()
         End While
-        Me.MyParent.grdFiles.ResumeLayout()
-        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
-        Me.MyParent.grdFiles.Enabled = True
-        Me.MyParent.dsFiles.ResumeBindingNotifications()
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.MyParent.grdFiles.ResumeLayout()
+                                        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
+                                        Me.MyParent.grdFiles.Enabled = True
+                                        Me.MyParent.dsFiles.ResumeBindingNotifications()
+                                        Me.Close()
+                                    End Sub))
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

@@ -8,6 +8,8 @@ Partial Class AeroWaitSpinner
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The frame timer is not in components, so it is stopped and released here.
+            If disposing Then tmr.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

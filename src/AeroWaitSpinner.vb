@@ -3,9 +3,9 @@ Imports System.Timers
 
 Public Class AeroWaitSpinner
     ''' <summary>
-    ''' Interval on this timer is in milliseconds.
+    ''' Interval on this timer is in milliseconds. Elapsed is raised on the UI thread.
     ''' </summary>
-    Private WithEvents tmr As New System.Timers.Timer()
+    Private WithEvents tmr As New System.Timers.Timer() With {.SynchronizingObject = Me}
     ''' <summary>
     ''' The frame counter is 1-based; the image shown is at index cnt - 1.
     ''' </summary>
@@ -64,8 +64,8 @@ Public Class AeroWaitSpinner
     End Property
 
     Private Sub tmr_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles tmr.Elapsed
-        ' Wraps back to the first image once cnt reaches the frame count.
-        If cnt = _numberOfFrames Then cnt = 1
+        ' Wraps back to the first image once cnt passes the frame count.
+        If cnt > _numberOfFrames Then cnt = 1
         Select Case _spinnerSize
             Case SpinnerSizeType.Medium
                 MyBase.BackgroundImage = imgMedium.Images(cnt - 1)

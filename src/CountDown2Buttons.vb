@@ -85,7 +85,7 @@ Public Class CountDown2Buttons
   Private Sub tmr_Elapsed(ByVal sender As Object, ByVal e As ElapsedEventArgs) Handles tmr.Elapsed
     cnt -= 1
     ' With Seconds = 5 the label reads 5, 4, 3, 2, 1, and the fifth tick hides the panel.
-    If cnt = 0 Then
+    If cnt <= 0 Then
       StopCountDown()
     Else
       lblCountDown.Text = _

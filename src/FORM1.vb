@@ -18,10 +18,13 @@ Public Class Form1
     End Sub
 
     Protected Overrides Sub OnPaintBackground(ByVal e As System.Windows.Forms.PaintEventArgs)
-        With e.Graphics
-            ' Replaces the BackColor fill entirely, scaling the image to the client area.
-            .DrawImage(My.Resources.BGFlourish, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height)
-        End With
+        ' Each read of the resource makes a new bitmap, so it is disposed after drawing.
+        Using bg As Bitmap = My.Resources.BGFlourish
+            With e.Graphics
+                ' Replaces the BackColor fill entirely, scaling the image to the client area.
+                .DrawImage(bg, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height)
+            End With
+        End Using
     End Sub
 
 End Class

@@ -94,6 +94,13 @@ Public Class MyMsgBox
         btnOK.Text = "OK"
         btnCancel.Text = "Cancel"
         btnSkip.Text = "Skip"
+        ' The designer's places are kept on the first call. The OK layouts move btnOK to the Cancel
+        ' place, so every call first puts it back in its own.
+        If Button1Location.IsEmpty Then
+            Button1Location = btnOK.Location
+            Button2Location = btnCancel.Location
+        End If
+        btnOK.Location = Button1Location
 
         'Configure the Buttons on the message
         Select Case Buttons

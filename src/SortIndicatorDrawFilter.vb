@@ -86,7 +86,7 @@ Public Class SortIndicatorDrawFilter
             img = New Bitmap(bitmap)
             ' Drawn at 16x16, 4 pixels left of and 8 below the element's corner. An element at
             ' (100, 2) draws at (96, 10).
-            drawParams.Graphics.DrawImage(bitmap, rect.X - 4, rect.Y + 8, 16, 16)
+            drawParams.Graphics.DrawImage(bitmap, New Rectangle(rect.X - 4, rect.Y + 8, 16, 16), 0, 0, bitmap.Width, bitmap.Height, GraphicsUnit.Pixel, ia)
         Catch ex As Exception
             ' Returning False lets the default drawing run when the image cannot be drawn.
             Return False
@@ -94,6 +94,7 @@ Public Class SortIndicatorDrawFilter
             If Not (img Is Nothing) Then
                 img.Dispose()
             End If
+            ia.Dispose()
         End Try
 
         ' Since this is all custom drawing, we'll return true indicating

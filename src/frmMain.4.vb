@@ -100,16 +100,20 @@ Partial Public Class frmMain
 
         StartLogFile()
 
-        'disable buttons
-        btnBack.Enabled = False
-        btnNext.Enabled = False
-        btnCancel.Enabled = False
-        btnStop.Enabled = True
-        btnSettings.Enabled = False
+        ' This runs on a worker thread, so the form's controls are changed on the UI thread
+        ' through Invoke.
+        Me.Invoke(New MethodInvoker(Sub()
+                                        'disable buttons
+                                        btnBack.Enabled = False
+                                        btnNext.Enabled = False
+                                        btnCancel.Enabled = False
+                                        btnStop.Enabled = True
+                                        btnSettings.Enabled = False
 
-        lblPercent.Text = 0
-        lblCurrentFile.Text = "Initializing..."
-        lblFileCounter.Text = "0 of " & lblNumFiles.Text
+                                        lblPercent.Text = 0
+                                        lblCurrentFile.Text = "Initializing..."
+                                        lblFileCounter.Text = "0 of " & lblNumFiles.Text
+                                    End Sub))
 
         Dim cnt As Integer = 0, hasProblems As Boolean = False
 
@@ -144,15 +148,15 @@ Partial Public Class frmMain
                     'here is where we always copy/move/renam files
 
                     cnt += 1
-                    lblFileCounter.Text = cnt & " of " & lblNumFiles.Text
+                    Me.Invoke(New MethodInvoker(Sub() lblFileCounter.Text = cnt & " of " & lblNumFiles.Text))
 
                     ' VB "/" divides as floating point and the Integer assignment rounds, so 1 of
                     ' 3 shows 33% and 2 of 3 shows 67%. If numFiles is 0 the result is infinity,
                     ' the conversion throws, and the outer Catch records it as an unknown error.
                     percent = cnt / numFiles * 100
-                    lblPercent.Text = percent & "%"
+                    Me.Invoke(New MethodInvoker(Sub() lblPercent.Text = percent & "%"))
 
-                    lblCurrentFile.Text = "Current File: " & drow("FilePath").ToString.Trim
+                    Me.Invoke(New MethodInvoker(Sub() lblCurrentFile.Text = "Current File: " & drow("FilePath").ToString.Trim))
 
                     ' Tags are written only for rows whose Status is "OK*". Other selected rows
                     ' are only moved or renamed.
@@ -171,6 +175,10 @@ Partial Public Class frmMain
                                 End Try
                             ElseIf drow("FilePath").ToString.ToLower.EndsWith(".m4a") OrElse drow("FilePath").ToString.ToLower.EndsWith(".m4p") Then
                                 tag = f.GetTag(TagLib.TagTypes.Apple)
+                            ElseIf drow("FilePath").ToString.ToLower.EndsWith(".ogg") Then
+                                tag = f.GetTag(TagLib.TagTypes.Xiph)
+                            ElseIf drow("FilePath").ToString.ToLower.EndsWith(".flac") Then
+                                tag = f.GetTag(TagLib.TagTypes.FlacMetadata)
                             End If
 
                             If Not tag Is Nothing Then
@@ -197,6 +205,7 @@ Partial Public Class frmMain
 
 
                         Catch ex As Exception
+                            hasProblems = True
                             Log("Problem with " & fsrc & ": " & ex.Message)
                         End Try
                     End If
@@ -212,6 +221,7 @@ Partial Public Class frmMain
                                 Directory.CreateDirectory(drow("NewDirectoryLocation"))
                             End If
                         Catch ex As Exception
+                            hasProblems = True
                             Log("Problem with " & fsrc & ": " & ex.Message)
                         End Try
 
@@ -233,6 +243,7 @@ Partial Public Class frmMain
                                 File.Move(drow("FilePath"), Path.Combine(drow("NewDirectoryLocation"), drow("NewFileName")))
 
                             Catch ex As Exception
+                                hasProblems = True
                                 Log("Problem with " & fsrc & ": " & ex.Message)
                             End Try
                         End If
@@ -247,7 +258,10 @@ Partial Public Class frmMain
                             Catch ex As Exception
                                 ' Errors whose message text contains "not find" are not logged.
                                 ' The check depends on the exception message wording.
-                                If Not ex.Message.ToLower.Contains("not find") Then Log("Problem with " & fsrc & ": " & ex.Message)
+                                If Not ex.Message.ToLower.Contains("not find") Then
+                                    hasProblems = True
+                                    Log("Problem with " & fsrc & ": " & ex.Message)
+                                End If
                             End Try
                         End If
                     End If
@@ -281,8 +295,8 @@ Partial Public Class frmMain
                 End If
 
             Catch ex As Exception
-                ' Only this outer Catch sets hasProblems. Errors caught by the inner Try blocks
-                ' are logged but still give the "successfully completed" message.
+                ' Errors caught by the inner Try blocks set hasProblems too, so any logged problem
+                ' gives the "completed with errors" message.
                 hasProblems = True
                 Log("Problem with " & fsrc & ": Unknown Error. Check to make sure the file was renamed or copied successfully.")
             End Try
@@ -291,25 +305,28 @@ Partial Public Class frmMain
 
 _EXIT:
 
-        lblStepDescription.Text = "Complete."
-        IsComplete = True
+        ' The message and the button changes belong to the UI thread too.
+        Me.Invoke(New MethodInvoker(Sub()
+                                        lblStepDescription.Text = "Complete."
+                                        IsComplete = True
 
-        Dim msg As New MyMsgBox
-        If Not hasProblems Then
-            msg.Show("Rename and organization complete. You can exit this program.", "SUCCESSFULLY COMPLETED", MyMsgBox.MyMsgBoxButtons.OK, MyMsgBox.MyMsgBoxButtonDefault.Button1)
-        Else
-            msg.Show("Rename and organization complete but had a few problems. You can view problem details in the log file " & LogFilePath & ". You can exit this program.", "COMPLETED WITH ERRORS", MyMsgBox.MyMsgBoxButtons.OK, MyMsgBox.MyMsgBoxButtonDefault.Button1)
-        End If
+                                        Dim msg As New MyMsgBox
+                                        If Not hasProblems Then
+                                            msg.Show("Rename and organization complete. You can exit this program.", "SUCCESSFULLY COMPLETED", MyMsgBox.MyMsgBoxButtons.OK, MyMsgBox.MyMsgBoxButtonDefault.Button1)
+                                        Else
+                                            msg.Show("Rename and organization complete but had a few problems. You can view problem details in the log file " & LogFilePath & ". You can exit this program.", "COMPLETED WITH ERRORS", MyMsgBox.MyMsgBoxButtons.OK, MyMsgBox.MyMsgBoxButtonDefault.Button1)
+                                        End If
 
-        msg.Dispose()
+                                        msg.Dispose()
 
-        btnCancel.Text = "Finish"
-        ttm2.GetUltraToolTip(btnCancel).ToolTipText = "Click to exit this program"
-        btnCancel.Enabled = True
-        btnPause.Enabled = False
-        btnStop.Enabled = False
-        btnSettings.Enabled = True
-        CanClose = True
+                                        btnCancel.Text = "Finish"
+                                        ttm2.GetUltraToolTip(btnCancel).ToolTipText = "Click to exit this program"
+                                        btnCancel.Enabled = True
+                                        btnPause.Enabled = False
+                                        btnStop.Enabled = False
+                                        btnSettings.Enabled = True
+                                        CanClose = True
+                                    End Sub))
 
         StopLogFile(hasProblems)
     End Sub
@@ -419,6 +436,7 @@ _EXIT:
                         msg.Dispose()
                         Return False
                     End If
+                    msg.Dispose()
                 End If
 
 
@@ -446,6 +464,7 @@ _EXIT:
                                 Return False
                             End Try
                         Else
+                            msg.Dispose()
                             Return False
                         End If
                     End If

@@ -57,6 +57,7 @@ Partial Public Class frmMain
         Else
             Try
                 ddDirFormat.Text = ddDirFormat.Text.Insert(ddDirFormat.Tag, "[" & e.Tool.Key.ToLower & "]")
+                ddDirFormat.Tag += ("[" & e.Tool.Key.ToLower & "]").Length
             Catch ex As Exception
                 ddDirFormat.Text &= "[" & e.Tool.Key.ToLower & "]"
             End Try
@@ -98,7 +99,7 @@ Partial Public Class frmMain
             ' gets used to insert text.
             ddFileFormat.Tag = ddFileFormat.SelectionStart
         Catch ex As Exception
-            ddDirFormat.Tag = -1
+            ddFileFormat.Tag = -1
         End Try
     End Sub
 

@@ -231,8 +231,10 @@ Partial Public Class frmMain
                             Cell.Appearance.ForeColor = Cell.Row.Cells("BitRate").Column.CellAppearance.ForeColor
                             Cell.ToolTipText = Cell.Column.Header.Caption & ": " & Cell.Value
                         End If
-                        ' Only tag cells get a baseline. Status and Selected are never compared.
-                        Cell.Tag = Cell.Value
+                        ' Only tag cells get a baseline. Status and Selected are never compared. It is
+                        ' taken when the row is loaded, so that neither re-initializing after an edit
+                        ' nor rebinding an edited ("OK*") row makes an edited value the baseline.
+                        If Not e.ReInitialize AndAlso Not e.Row.Cells("Status").Value = "OK*" Then Cell.Tag = Cell.Value
                 End Select
             Catch ex As Exception
 
@@ -247,6 +249,8 @@ Partial Public Class frmMain
             Dim grabTheseFiles As List(Of String) = newForm.FileTypes
             newForm.Dispose()
             AddFolder(grabThisFolder, grabTheseFiles)
+        Else
+            newForm.Dispose()
         End If
     End Sub
 

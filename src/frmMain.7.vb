@@ -36,9 +36,9 @@ Partial Public Class frmMain
             Try
                 ' Rows whose value is "!" add nothing to the list.
                 If Not f("Artist") = "!" Then
-                    ' FindString returns -1 only when the text is not yet listed, so each distinct
-                    ' value appears once however many files share it.
-                    If grdFiles.DisplayLayout.ValueLists("Artists").FindString(f("Artist")) = -1 Then
+                    ' FindStringExact returns -1 only when the text is not yet listed, so each
+                    ' distinct value appears once however many files share it.
+                    If grdFiles.DisplayLayout.ValueLists("Artists").FindStringExact(f("Artist")) = -1 Then
                         ' The value serves as both the data value and the display text.
                         grdFiles.DisplayLayout.ValueLists("Artists").ValueListItems.Add(f("Artist"), CStr(f("Artist")))
                     End If
@@ -47,7 +47,7 @@ Partial Public Class frmMain
             End Try
             Try
                 If Not f("Album") = "!" Then
-                    If grdFiles.DisplayLayout.ValueLists("Albums").FindString(f("Album")) = -1 Then
+                    If grdFiles.DisplayLayout.ValueLists("Albums").FindStringExact(f("Album")) = -1 Then
                         grdFiles.DisplayLayout.ValueLists("Albums").ValueListItems.Add(f("Album"), CStr(f("Album")))
                     End If
                 End If
@@ -55,7 +55,7 @@ Partial Public Class frmMain
             End Try
             Try
                 If Not f("Genre") = "!" Then
-                    If grdFiles.DisplayLayout.ValueLists("Genres").FindString(f("Genre")) = -1 Then
+                    If grdFiles.DisplayLayout.ValueLists("Genres").FindStringExact(f("Genre")) = -1 Then
                         grdFiles.DisplayLayout.ValueLists("Genres").ValueListItems.Add(f("Genre"), CStr(f("Genre")))
                     End If
                 End If

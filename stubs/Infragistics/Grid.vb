@@ -488,6 +488,8 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Public ReadOnly Property Row As UltraGridRow
+        ''' <summary>Always False: this grid raises InitializeRow only for rows it has not shown before.</summary>
+        Public ReadOnly Property ReInitialize As Boolean
     End Class
 
     ''' <summary>Shows an UltraDataSource in a DataGridView laid out as the designer's band says.</summary>

@@ -208,7 +208,7 @@ Namespace Infragistics.Win
         Public ReadOnly Property ValueListItems As New ValueListItemsCollection
 
         ''' <summary>Index of the first item whose text equals the given text (ignoring case), or -1.</summary>
-        Public Function FindString(ByVal text As String) As Integer
+        Public Function FindStringExact(ByVal text As String) As Integer
             For i As Integer = 0 To ValueListItems.Count - 1
                 If String.Equals(ValueListItems(i).DisplayText, text, StringComparison.OrdinalIgnoreCase) Then Return i
             Next

@@ -1,7 +1,7 @@
 Imports AudioBot
 Imports ProductRegistration
 
-''' <summary>AudioFile, the folder search of Add Folder, and the registration dialog's trial flow.</summary>
+''' <summary>AudioFile, the folder search of Add Folder, the registration dialog's trial flow and spinner, and the grid's sort arrow.</summary>
 Public Class ClassTests
 
     Private Shared Function WithId3v1(ByVal artist As String, ByVal comment28 As Byte, ByVal track As Byte) As String
@@ -99,6 +99,46 @@ Public Class ClassTests
                 dialog.CountDown2Buttons1.btnCancel.PerformClick()
                 Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSpinnerShowsEveryFrameOnTheUiThread()
+        Run(Sub()
+                Dim form As New Form
+                Dim spinner As New AeroWaitSpinner With {.SpinnerSize = AeroWaitSpinner.SpinnerSizeType.Small}
+                form.Controls.Add(spinner)
+                form.Show()
+                Dim frames As New List(Of String), threads As New HashSet(Of Integer)
+                AddHandler spinner.BackgroundImageChanged, Sub()
+                                                               If spinner.BackgroundImage Is Nothing Then Return
+                                                               threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                                               frames.Add(Convert.ToBase64String(CType(New ImageConverter().ConvertTo(spinner.BackgroundImage, GetType(Byte())), Byte())))
+                                                           End Sub
+                spinner.State = AeroWaitSpinner.SpinnerState.Started
+                Dim count As Integer = spinner.imgSmall.Images.Count
+                Assert.True(WaitFor(Function() frames.Count >= count))
+                Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, threads)
+                Assert.Equal(count, frames.Distinct().Count())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSortArrowIsDrawnWithItsWhiteMadeTransparent()
+        Dim arrow As New Bitmap(16, 16), header As New Bitmap(40, 40)
+        Using g = Graphics.FromImage(arrow)
+            g.Clear(Color.White)
+            g.FillRectangle(Brushes.Black, 6, 6, 4, 4)
+        End Using
+        Using g = Graphics.FromImage(header)
+            g.Clear(Color.Red)
+            Dim column As New Infragistics.Win.UltraWinGrid.UltraGridColumn("Artist", sortIndicator:=Infragistics.Win.UltraWinGrid.SortIndicator.Ascending)
+            Dim params As New Infragistics.Win.UIElementDrawParams With {.Graphics = g,
+                .Element = New Infragistics.Win.UltraWinGrid.SortIndicatorUIElement(New Rectangle(10, 0, 12, 20), column.Header)}
+            Assert.True(New SortIndicatorDrawFilter(arrow, arrow).DrawElement(Infragistics.Win.DrawPhase.BeforeDrawElement, params))
+        End Using
+        ' The arrow lands at (6, 8): its black middle is drawn, its white corner leaves the header's red.
+        Assert.Equal(Color.Black.ToArgb(), header.GetPixel(14, 16).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), header.GetPixel(7, 9).ToArgb())
     End Sub
 
 End Class

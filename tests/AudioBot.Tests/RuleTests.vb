@@ -53,6 +53,9 @@ Public Class RuleTests
                 Assert.Equal("OK", row.Cells("Status").Value)
                 row.Cells("TrackNumber").Value = "9"
                 Assert.Equal("09 - Band - Song.mp3", row.Cells("NewFileName").Value)
+                main.grdFiles.DataBind()
+                row.Cells("Title").Value = "Song"
+                Assert.Equal("OK*", row.Cells("Status").Value)
                 row.Cells("Artist").Value = ""
                 Assert.Equal("!", row.Cells("Status").Value)
                 Assert.Equal(True, row.Cells("Selected").Value)
@@ -122,15 +125,19 @@ Public Class RuleTests
                 main.chkMovePics.Checked = True
                 main.chkDeleteDir.Checked = True
                 main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
+                main.AddFile(MakeFlac(Path.Combine(NewFolder(), "b.flac"), "Other", "Band", "Album", 2))
                 IO.File.WriteAllText(Path.Combine(source, "albumart_large.jpg"), "")
                 main.grdFiles.DataBind()
-                main.grdFiles.Rows.Single().Cells("Album").Value = "Fixed"
-                main.lblNumFiles.Text = "1"
+                For Each row In main.grdFiles.Rows
+                    row.Cells("Album").Value = "Fixed"
+                Next
+                main.lblNumFiles.Text = "2"
                 Answer(Click("OK"))
                 CallPrivate(main, "StartOrganizing")
 
                 Dim moved As String = Path.Combine(target, "Band", "Fixed", "01 - Band - Song.mp3")
                 Assert.Equal("Fixed", TagLib.File.Create(moved).Tag.Album)
+                Assert.Equal("Fixed", TagLib.File.Create(Path.Combine(target, "Band", "Fixed", "02 - Band - Other.flac")).Tag.Album)
                 Assert.True(IO.File.Exists(Path.Combine(target, "Band", "Fixed", "albumart_large.jpg")))
                 Assert.False(Directory.Exists(source))
             End Sub)
@@ -143,10 +150,16 @@ Public Class RuleTests
                 Dim main = MainWithFormats(NewFolder())
                 main.chkSortFiles.Checked = False
                 main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 3))
-                main.lblNumFiles.Text = "1"
-                Answer(Click("OK"))
+                main.AddFile(MakeMp3(Path.Combine(source, "b.mp3"), "Typo", "Band", "Album", 4))
+                main.grdFiles.DataBind()
+                main.grdFiles.Rows.First(Function(row) CStr(row.Cells("Title").Value) = "Typo").Cells("Year").Value = "20O7"
+                main.lblNumFiles.Text = "2"
+                Dim seen As New List(Of String)
+                Answer(Click("OK", seen))
                 CallPrivate(main, "StartOrganizing")
-                Assert.Equal({"03 - Band - Song.mp3"}, Directory.GetFiles(source).Select(Function(f) Path.GetFileName(f)).ToArray())
+                Assert.Equal({"03 - Band - Song.mp3", "04 - Band - Typo.mp3"}, Directory.GetFiles(source).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
+                ' The year could not be written to the second file's tag.
+                Assert.Equal({"COMPLETED WITH ERRORS - AudioBot"}, seen)
             End Sub)
     End Sub
 

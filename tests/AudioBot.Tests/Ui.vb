@@ -98,12 +98,14 @@ Public Module Ui
         Return condition()
     End Function
 
-    ''' <summary>Starts the main form as the program does: its Load runs the licence check, and the trial is continued.</summary>
+    ''' <summary>Starts the main form as the program does: its Load runs the licence check, and the trial is continued.
+    ''' Controls then throw when a worker thread touches them, as under a debugger.</summary>
     Public Function StartMain() As AudioBot.frmMain
         Dim main As New AudioBot.frmMain
         Answer(Click("Continue"))
         main.Show()
         Application.DoEvents()
+        Control.CheckForIllegalCrossThreadCalls = True
         Return main
     End Function
 
@@ -142,6 +144,27 @@ Public Module Ui
         tagged.Tag.Track = track
         If genre <> "" Then tagged.Tag.Genres = {genre}
         tagged.Tag.Year = year
+        tagged.Save()
+        Return file
+    End Function
+
+    ''' <summary>Writes a short FLAC file (its stream info and no audio) and gives it these tags.</summary>
+    Public Function MakeFlac(ByVal file As String, ByVal title As String, ByVal artist As String, ByVal album As String, ByVal track As UInteger) As String
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        Dim header(41) As Byte
+        Text.Encoding.ASCII.GetBytes("fLaC").CopyTo(header, 0)
+        header(4) = &H80 : header(7) = 34
+        ' Block sizes 4096; 44100 Hz, 2 channels, 16 bits per sample.
+        header(8) = &H10 : header(10) = &H10
+        header(18) = &HA : header(19) = &HC4 : header(20) = &H42 : header(21) = &HF0
+        IO.File.WriteAllBytes(file, header)
+        Dim tagged = TagLib.File.Create(file)
+        tagged.Tag.Title = title
+        tagged.Tag.Performers = {artist}
+        tagged.Tag.Album = album
+        tagged.Tag.Track = track
+        tagged.Tag.Genres = {"Rock"}
+        tagged.Tag.Year = 2007
         tagged.Save()
         Return file
     End Function
