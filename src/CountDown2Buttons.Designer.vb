@@ -9,6 +9,8 @@ Partial Class CountDown2Buttons
       If disposing AndAlso components IsNot Nothing Then
         components.Dispose()
       End If
+      ' The countdown timer is not in components, so it is stopped and released here.
+      If disposing Then tmr.Dispose()
     Finally
       MyBase.Dispose(disposing)
     End Try
