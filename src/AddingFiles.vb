@@ -85,13 +85,13 @@ Public Class AddingFiles
         IsCanceled = True
         Me.Invoke(New MethodInvoker(Sub() btnCancel.Enabled = False))
         cnt3 = 0
-        ' Pumps messages about 150 times with 2 ms sleeps, at least 300 ms, before the grid
-        ' resumes.
+        ' Has the UI thread pump its messages about 150 times with 2 ms sleeps, at least 300 ms,
+        ' before the grid resumes.
         While cnt3 <> 150
             cnt3 = cnt3 + 1
-            Application.DoEvents()
+            Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
             System.Threading.Thread.Sleep(2)
-            Application.DoEvents()
+            Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
         End While
         Me.Invoke(New MethodInvoker(Sub()
                                         Me.MyParent.grdFiles.ResumeLayout()

@@ -138,7 +138,7 @@ Partial Public Class frmMain
                 ' A pause holds the run here until Resume, or until Stop ends it.
                 While IsPaused AndAlso Not IsStopped
                     Threading.Thread.Sleep(10)
-                    Application.DoEvents()
+                    Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
                 End While
                 ' Stopping jumps past the loop, but the completion message, button reset and log
                 ' footer below still run.
