@@ -163,16 +163,22 @@ Public Class RuleTests
             End Sub)
     End Sub
 
+    ''' <summary>Goes through the steps with a.mp3 of the source folder and starts organizing it with Pause pressed.</summary>
+    Private Shared Function StartPausedRun(ByVal source As String) As frmMain
+        Dim main = MainWithFormats(NewFolder())
+        main.btnNext.PerformClick()
+        main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
+        main.btnNext.PerformClick()
+        CallPrivate(main, "btnPause_Click", main.btnPause, EventArgs.Empty)
+        main.btnNext.PerformClick()
+        Return main
+    End Function
+
     <Fact>
     Public Sub PauseHoldsTheRunUntilResume()
         Run(Sub()
                 Dim source As String = NewFolder()
-                Dim main = MainWithFormats(NewFolder())
-                main.btnNext.PerformClick()
-                main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
-                main.btnNext.PerformClick()
-                CallPrivate(main, "btnPause_Click", main.btnPause, EventArgs.Empty)
-                main.btnNext.PerformClick()
+                Dim main = StartPausedRun(source)
                 Assert.False(WaitFor(Function() Not IO.File.Exists(Path.Combine(source, "a.mp3")), 1))
                 Assert.Equal("RESUME", main.btnPause.Text)
                 Answer(Click("OK"))
@@ -186,12 +192,7 @@ Public Class RuleTests
     Public Sub StopAsksAndEndsAPausedRun()
         Run(Sub()
                 Dim source As String = NewFolder()
-                Dim main = MainWithFormats(NewFolder())
-                main.btnNext.PerformClick()
-                main.AddFile(MakeMp3(Path.Combine(source, "a.mp3"), "Song", "Band", "Album", 1))
-                main.btnNext.PerformClick()
-                CallPrivate(main, "btnPause_Click", main.btnPause, EventArgs.Empty)
-                main.btnNext.PerformClick()
+                Dim main = StartPausedRun(source)
                 Dim seen As New List(Of String)
                 Answer(Click("Yes", seen), Click("OK", seen))
                 main.btnStop.PerformClick()
