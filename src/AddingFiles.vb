@@ -48,12 +48,12 @@ Public Class AddingFiles
         Else
             Me.Invoke(New MethodInvoker(Sub() lblTitle.Text = "Adding File"))
         End If
-        Dim cnt2 As Integer
-        Dim cnt3 As Integer
+        Dim fileIndex As Integer
+        Dim pumpCount As Integer
         Dim pct As Integer = 0
         Dim lastpct As Integer
         lastpct = 0
-        For cnt2 = 0 To cnt - 1
+        For fileIndex = 0 To cnt - 1
             If IsCanceled Then
                 Me.Invoke(New MethodInvoker(Sub()
                                                 Me.MyParent.grdFiles.ResumeLayout()
@@ -65,12 +65,12 @@ Public Class AddingFiles
             End If
             Try
                 If cnt < 100 Then
-                    Me.Invoke(New MethodInvoker(Sub() lblCount.Text = cnt2 + 1 & " of " & cnt))
-                    Me.Invoke(New MethodInvoker(Sub() lblText.Text = FilesToAdd(cnt2)))
+                    Me.Invoke(New MethodInvoker(Sub() lblCount.Text = fileIndex + 1 & " of " & cnt))
+                    Me.Invoke(New MethodInvoker(Sub() lblText.Text = FilesToAdd(fileIndex)))
                 Else
                     ' VB "/" divides as Double, then rounds into Integer: 200 files at index 10
                     ' gives 5.
-                    pct = (cnt2 / cnt) * 100
+                    pct = (fileIndex / cnt) * 100
                     ' Redraw only per 5-point step or at 100.
                     If pct = 100 OrElse pct >= lastpct + 5 Then
                         Me.Invoke(New MethodInvoker(Sub() lblCount.Text = pct & "%"))
@@ -80,15 +80,15 @@ Public Class AddingFiles
             Catch ex As Exception
                 MsgBox("bad error: " & ex.Message)
             End Try
-            Me.Invoke(New Action(Of String)(AddressOf Me.MyParent.AddFile), FilesToAdd(cnt2))
+            Me.Invoke(New Action(Of String)(AddressOf Me.MyParent.AddFile), FilesToAdd(fileIndex))
         Next
         IsCanceled = True
         Me.Invoke(New MethodInvoker(Sub() btnCancel.Enabled = False))
-        cnt3 = 0
+        pumpCount = 0
         ' Has the UI thread pump its messages about 150 times with 2 ms sleeps, at least 300 ms,
         ' before the grid resumes.
-        While cnt3 <> 150
-            cnt3 = cnt3 + 1
+        While pumpCount <> 150
+            pumpCount = pumpCount + 1
             Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
             System.Threading.Thread.Sleep(2)
             Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))

@@ -204,7 +204,7 @@ Public Class MyMsgBox
         End If
     End Sub
 
-    Private Sub CustomPanel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
+    Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
         Me.Opacity = 1
     End Sub
 

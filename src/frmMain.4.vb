@@ -489,7 +489,7 @@ _EXIT:
                 End If
 
                 Dim showMissingFieldsWarning As Boolean = False
-                Dim renameDoneSuccessfully As Boolean = False
+                Dim anyRowSelected As Boolean = False
 
                 Dim row As Infragistics.Win.UltraWinGrid.UltraGridRow
                 Dim enumerator = grdFiles.Rows.GetEnumerator()
@@ -498,7 +498,7 @@ _EXIT:
 
                     If row.Cells("Status").Value = "!" AndAlso row.Cells("Selected").Value Then showMissingFieldsWarning = True
                     ' Becomes True once any row is selected and then stays True.
-                    If Not renameDoneSuccessfully Then renameDoneSuccessfully = CBool(row.Cells("Selected").Value)
+                    If Not anyRowSelected Then anyRowSelected = CBool(row.Cells("Selected").Value)
                 End While
 
                 If showMissingFieldsWarning Then
@@ -513,7 +513,7 @@ _EXIT:
 
                 End If
 
-                If Not renameDoneSuccessfully Then
+                If Not anyRowSelected Then
                     Dim msg As New MyMsgBox
                     msg.Show("Please select at least 1 file to be renamed or organized.", "NO FILE SELECTED", MyMsgBox.MyMsgBoxButtons.OK, MyMsgBox.MyMsgBoxButtonDefault.Button1)
                     msg.Dispose()

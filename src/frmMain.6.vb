@@ -67,7 +67,7 @@ Partial Public Class frmMain
                 ' This check runs even when the edited cell is DBNull, so Status is always
                 ' refreshed.
                 Dim isMissingInfo As Boolean = False
-                Dim isMissingDefaultTagInfo As Boolean = False
+                Dim isTagInfoChanged As Boolean = False
 
                 For Each Cell As UltraGridCell In e.Cell.Row.Cells
                     Select Case Cell.Column.Key
@@ -75,7 +75,7 @@ Partial Public Class frmMain
                             ' Tag holds the value the row was loaded with (see InitializeRow). Any
                             ' difference marks the row as edited, which Status shows as "OK*".
                             If (Not Cell.Tag = Cell.Value) Then
-                                isMissingDefaultTagInfo = True
+                                isTagInfoChanged = True
                             End If
                     End Select
                 Next
@@ -161,7 +161,7 @@ Partial Public Class frmMain
 
                 ' Missing info takes precedence over edited info, giving "!", then "OK*", then
                 ' "OK".
-                e.Cell.Row.Cells("Status").Value = IIf(isMissingInfo = True, "!", IIf(isMissingDefaultTagInfo = True, "OK*", "OK"))
+                e.Cell.Row.Cells("Status").Value = IIf(isMissingInfo = True, "!", IIf(isTagInfoChanged = True, "OK*", "OK"))
                 grdFiles.UpdateData()
                 ' The Status column is resized because its text can change length between "!" and
                 ' "OK*".

@@ -28,35 +28,35 @@ Partial Public Class frmMain
         grdFiles.DisplayLayout.ValueLists("Artists").ValueListItems.Clear()
         grdFiles.DisplayLayout.ValueLists("Albums").ValueListItems.Clear()
         grdFiles.DisplayLayout.ValueLists("Genres").ValueListItems.Clear()
-        Dim f As Infragistics.Win.UltraWinDataSource.UltraDataRow
-        For Each f In dsFiles.Rows
+        Dim row As Infragistics.Win.UltraWinDataSource.UltraDataRow
+        For Each row In dsFiles.Rows
             ' Each field has its own Try, so a value that cannot be compared or added is skipped
             ' without losing the other two fields or the remaining rows; the exception is
             ' discarded.
             Try
                 ' Rows whose value is "!" add nothing to the list.
-                If Not f("Artist") = "!" Then
+                If Not row("Artist") = "!" Then
                     ' FindStringExact returns -1 only when the text is not yet listed, so each
                     ' distinct value appears once however many files share it.
-                    If grdFiles.DisplayLayout.ValueLists("Artists").FindStringExact(f("Artist")) = -1 Then
+                    If grdFiles.DisplayLayout.ValueLists("Artists").FindStringExact(row("Artist")) = -1 Then
                         ' The value serves as both the data value and the display text.
-                        grdFiles.DisplayLayout.ValueLists("Artists").ValueListItems.Add(f("Artist"), CStr(f("Artist")))
+                        grdFiles.DisplayLayout.ValueLists("Artists").ValueListItems.Add(row("Artist"), CStr(row("Artist")))
                     End If
                 End If
             Catch ex As Exception
             End Try
             Try
-                If Not f("Album") = "!" Then
-                    If grdFiles.DisplayLayout.ValueLists("Albums").FindStringExact(f("Album")) = -1 Then
-                        grdFiles.DisplayLayout.ValueLists("Albums").ValueListItems.Add(f("Album"), CStr(f("Album")))
+                If Not row("Album") = "!" Then
+                    If grdFiles.DisplayLayout.ValueLists("Albums").FindStringExact(row("Album")) = -1 Then
+                        grdFiles.DisplayLayout.ValueLists("Albums").ValueListItems.Add(row("Album"), CStr(row("Album")))
                     End If
                 End If
             Catch ex As Exception
             End Try
             Try
-                If Not f("Genre") = "!" Then
-                    If grdFiles.DisplayLayout.ValueLists("Genres").FindStringExact(f("Genre")) = -1 Then
-                        grdFiles.DisplayLayout.ValueLists("Genres").ValueListItems.Add(f("Genre"), CStr(f("Genre")))
+                If Not row("Genre") = "!" Then
+                    If grdFiles.DisplayLayout.ValueLists("Genres").FindStringExact(row("Genre")) = -1 Then
+                        grdFiles.DisplayLayout.ValueLists("Genres").ValueListItems.Add(row("Genre"), CStr(row("Genre")))
                     End If
                 End If
             Catch ex As Exception
