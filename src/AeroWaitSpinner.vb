@@ -13,7 +13,7 @@ Public Class AeroWaitSpinner
     Dim _numberOfFrames As Integer = 0
 
     Private _spinnerSize As SpinnerSizeType
-    <Description("Sets the spinner size"), Category("Design"), DefaultValue(0)> _
+    <Description("Sets the spinner size"), Category("Design"), DefaultValue(SpinnerSizeType.Small)> _
     Public Property SpinnerSize() As SpinnerSizeType
         Get
             Return _spinnerSize
@@ -28,10 +28,7 @@ Public Class AeroWaitSpinner
     End Property
 
     Private _state As SpinnerState = SpinnerState.Stopped
-    ''' <summary>
-    ''' DefaultValue(1) is SpinnerState.Stopped, matching the initial _state.
-    ''' </summary>
-    <Category("Design"), Description("Stops or starts the spinner."), DefaultValue(1)> _
+    <Category("Design"), Description("Stops or starts the spinner."), DefaultValue(SpinnerState.Stopped)> _
     Public Property State() As SpinnerState
         Get
             Return _state

@@ -306,8 +306,7 @@ Partial Public Class frmMain
     Private Sub btnClearList_Click(sender As System.Object, e As System.EventArgs) Handles btnClearList.Click
         If dsFiles.Rows.Count < 1 Then Exit Sub
         Dim m As New MyMsgBox
-        ' 6 is the numeric value of DialogResult.Yes.
-        If m.Show("Are you sure you want to remove all of the songs from the list?", "REMOVE SONGS FROM LIST", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button1) = 6 Then
+        If m.Show("Are you sure you want to remove all of the songs from the list?", "REMOVE SONGS FROM LIST", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button1) = Windows.Forms.DialogResult.Yes Then
             dsFiles.Rows.Clear()
             grdFiles.DataBind()
         End If
@@ -347,7 +346,7 @@ Partial Public Class frmMain
     Private Sub btnStop_Click(sender As System.Object, e As System.EventArgs) Handles btnStop.Click
         Dim m As New MyMsgBox
         ' No is the default button, so pressing Enter does not stop the process.
-        If m.Show("Stopping the rename and organization process may cause unexpected results. Are you sure you want to stop this process?", "STOP RENAME AND ORGANIZING", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button2) = 6 Then
+        If m.Show("Stopping the rename and organization process may cause unexpected results. Are you sure you want to stop this process?", "STOP RENAME AND ORGANIZING", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button2) = Windows.Forms.DialogResult.Yes Then
             IsStopped = True
         End If
         m.Dispose()
@@ -359,7 +358,7 @@ Partial Public Class frmMain
         If Not CanClose Then
             Dim m As New MyMsgBox
             ' No is the default button here too, so closing needs an explicit Yes.
-            If m.Show("Are you sure you want to exit and loose any changes you have made?", "CLOSE THIS PROGRAM", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button2) = 6 Then
+            If m.Show("Are you sure you want to exit and loose any changes you have made?", "CLOSE THIS PROGRAM", MyMsgBox.MyMsgBoxButtons.YesNo, MyMsgBox.MyMsgBoxButtonDefault.Button2) = Windows.Forms.DialogResult.Yes Then
                 CanClose = True
                 m.Dispose()
                 Me.Close()
