@@ -25,10 +25,10 @@ Public Class SortIndicatorDrawFilter
     Public Overridable Function GetPhasesToFilter(ByRef drawParams As UIElementDrawParams) As DrawPhase Implements IUIElementDrawFilter.GetPhasesToFilter
         ' The type must match exactly, so subclasses of the sort indicator element keep their
         ' default drawing.
-        If drawParams.Element.[GetType]().Equals((GetType(SortIndicatorUIElement))) Then
+        If drawParams.Element.GetType().Equals(GetType(SortIndicatorUIElement)) Then
             Return DrawPhase.BeforeDrawElement
         Else
-            Return Nothing
+            Return DrawPhase.None
         End If
     End Function
 
@@ -79,11 +79,7 @@ Public Class SortIndicatorDrawFilter
             bitmap = descendingImage
         End If
 
-        Dim img As Bitmap = Nothing
-
-
         Try
-            img = New Bitmap(bitmap)
             ' Drawn at 16x16, 4 pixels left of and 8 below the element's corner. An element at
             ' (100, 2) draws at (96, 10).
             drawParams.Graphics.DrawImage(bitmap, New Rectangle(rect.X - 4, rect.Y + 8, 16, 16), 0, 0, bitmap.Width, bitmap.Height, GraphicsUnit.Pixel, ia)
@@ -91,9 +87,6 @@ Public Class SortIndicatorDrawFilter
             ' Returning False lets the default drawing run when the image cannot be drawn.
             Return False
         Finally
-            If Not (img Is Nothing) Then
-                img.Dispose()
-            End If
             ia.Dispose()
         End Try
 

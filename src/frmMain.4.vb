@@ -491,15 +491,11 @@ _EXIT:
                 Dim showMissingFieldsWarning As Boolean = False
                 Dim anyRowSelected As Boolean = False
 
-                Dim row As Infragistics.Win.UltraWinGrid.UltraGridRow
-                Dim enumerator = grdFiles.Rows.GetEnumerator()
-                While enumerator.MoveNext()
-                    row = enumerator.Current
-
+                For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In grdFiles.Rows
                     If row.Cells("Status").Value = "!" AndAlso row.Cells("Selected").Value Then showMissingFieldsWarning = True
                     ' Becomes True once any row is selected and then stays True.
                     If Not anyRowSelected Then anyRowSelected = CBool(row.Cells("Selected").Value)
-                End While
+                Next
 
                 If showMissingFieldsWarning Then
                     Dim msg As New MyMsgBox
@@ -587,15 +583,12 @@ _EXIT:
         End If
 
         Try
-            Try
-                ' Replace is case-sensitive, so only lowercase placeholders are filled. ".mp3" is
-                ' appended whatever the real extension is.
-                lblExample.Text = ddFileFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist).Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title).Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year) & ".mp3"
+            ' Replace is case-sensitive, so only lowercase placeholders are filled. ".mp3" is
+            ' appended whatever the real extension is.
+            lblExample.Text = ddFileFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist).Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title).Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year) & ".mp3"
 
-            Catch ex As Exception
-                lblExample.Text = ""
-            End Try
         Catch ex As Exception
+            lblExample.Text = ""
         End Try
     End Sub
 

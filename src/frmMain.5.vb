@@ -76,18 +76,15 @@ Partial Public Class frmMain
             lblDirExample.Text = IIf(txtTargetDir.Text <> "", txtTargetDir.Text.Trim, "please specify a target directory")
         Else
             Try
-                Try
-                    Dim DirTmp As String = ddDirFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist) _
-                                        .Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title) _
-                                        .Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year)
-                    ' Path.Combine throws on characters invalid in a path, and that leaves the
-                    ' preview blank. An empty format also shows an empty preview.
-                    If DirTmp <> "" Then DirTmp = Path.Combine(IIf(txtTargetDir.Text.Trim <> "", txtTargetDir.Text.Trim, ""), DirTmp)
-                    lblDirExample.Text = DirTmp
-                Catch ex As Exception
-                    lblDirExample.Text = ""
-                End Try
-            Catch exc As Exception
+                Dim DirTmp As String = ddDirFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist) _
+                                    .Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title) _
+                                    .Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year)
+                ' Path.Combine throws on characters invalid in a path, and that leaves the
+                ' preview blank. An empty format also shows an empty preview.
+                If DirTmp <> "" Then DirTmp = Path.Combine(IIf(txtTargetDir.Text.Trim <> "", txtTargetDir.Text.Trim, ""), DirTmp)
+                lblDirExample.Text = DirTmp
+            Catch ex As Exception
+                lblDirExample.Text = ""
             End Try
         End If
     End Sub
@@ -118,16 +115,13 @@ Partial Public Class frmMain
             lblDirExample.Text = IIf(txtTargetDir.Text <> "", txtTargetDir.Text.Trim, "please specify a target directory")
         Else
             Try
-                Try
-                    Dim DirTmp As String = ddDirFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist) _
-                                        .Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title) _
-                                        .Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year)
-                    If DirTmp <> "" Then DirTmp = Path.Combine(IIf(txtTargetDir.Text.Trim <> "", txtTargetDir.Text.Trim, ""), DirTmp)
-                    lblDirExample.Text = DirTmp
-                Catch ex As Exception
-                    lblDirExample.Text = ""
-                End Try
-            Catch exc As Exception
+                Dim DirTmp As String = ddDirFormat.Text.Replace("[album]", Album).Replace("[artist]", Artist) _
+                                    .Replace("[tracknumber]", TrackNumber).Replace("[songtitle]", Title) _
+                                    .Replace("[genre]", Genre).Replace("[bitrate]", BitRate).Replace("[year]", Year)
+                If DirTmp <> "" Then DirTmp = Path.Combine(IIf(txtTargetDir.Text.Trim <> "", txtTargetDir.Text.Trim, ""), DirTmp)
+                lblDirExample.Text = DirTmp
+            Catch ex As Exception
+                lblDirExample.Text = ""
             End Try
         End If
     End Sub
