@@ -34,8 +34,7 @@ Public Class AddingFiles
     Private Sub AddFiles()
         ' This runs on a worker thread, so the labels, the parent grid and the rows are changed on
         ' the UI thread through Invoke.
-        ' These four changes are undone both in the cancel branch and after the loop; keep the two
-        ' in step.
+        ' ResumeGridAndClose undoes these four changes, when cancelled and after the loop.
         Me.Invoke(New MethodInvoker(Sub()
                                         Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.None
                                         Me.MyParent.grdFiles.SuspendLayout()
@@ -55,13 +54,7 @@ Public Class AddingFiles
         lastpct = 0
         For fileIndex = 0 To cnt - 1
             If IsCanceled Then
-                Me.Invoke(New MethodInvoker(Sub()
-                                                Me.MyParent.grdFiles.ResumeLayout()
-                                                Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
-                                                Me.MyParent.grdFiles.Enabled = True
-                                                Me.MyParent.dsFiles.ResumeBindingNotifications()
-                                                Me.Close()
-                                            End Sub))
+                Me.Invoke(New MethodInvoker(AddressOf ResumeGridAndClose))
             End If
             Try
                 If cnt < 100 Then
@@ -93,13 +86,18 @@ Public Class AddingFiles
             System.Threading.Thread.Sleep(2)
             Me.Invoke(New MethodInvoker(AddressOf Application.DoEvents))
         End While
-        Me.Invoke(New MethodInvoker(Sub()
-                                        Me.MyParent.grdFiles.ResumeLayout()
-                                        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
-                                        Me.MyParent.grdFiles.Enabled = True
-                                        Me.MyParent.dsFiles.ResumeBindingNotifications()
-                                        Me.Close()
-                                    End Sub))
+        Me.Invoke(New MethodInvoker(AddressOf ResumeGridAndClose))
+    End Sub
+
+    ''' <summary>
+    ''' Undoes the four grid changes made when adding starts, then closes the dialog. Runs on the UI thread.
+    ''' </summary>
+    Private Sub ResumeGridAndClose()
+        Me.MyParent.grdFiles.ResumeLayout()
+        Me.MyParent.grdFiles.DisplayLayout.Scrollbars = Infragistics.Win.UltraWinGrid.Scrollbars.Automatic
+        Me.MyParent.grdFiles.Enabled = True
+        Me.MyParent.dsFiles.ResumeBindingNotifications()
+        Me.Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
