@@ -137,6 +137,12 @@ Public Module Ui
                 stream.Write(frame, 0, frame.Length)
             Next
         End Using
+        Return WithTags(file, title, artist, album, track, genre, year)
+    End Function
+
+    ''' <summary>Gives a music file these tags; an empty artist or genre is left out.</summary>
+    Private Function WithTags(ByVal file As String, ByVal title As String, ByVal artist As String, ByVal album As String, ByVal track As UInteger,
+                              ByVal genre As String, ByVal year As UInteger) As String
         Dim tagged = TagLib.File.Create(file)
         tagged.Tag.Title = title
         If artist <> "" Then tagged.Tag.Performers = {artist}
@@ -158,15 +164,7 @@ Public Module Ui
         header(8) = &H10 : header(10) = &H10
         header(18) = &HA : header(19) = &HC4 : header(20) = &H42 : header(21) = &HF0
         IO.File.WriteAllBytes(file, header)
-        Dim tagged = TagLib.File.Create(file)
-        tagged.Tag.Title = title
-        tagged.Tag.Performers = {artist}
-        tagged.Tag.Album = album
-        tagged.Tag.Track = track
-        tagged.Tag.Genres = {"Rock"}
-        tagged.Tag.Year = 2007
-        tagged.Save()
-        Return file
+        Return WithTags(file, title, artist, album, track, "Rock", 2007)
     End Function
 
     Public Function Cell(ByVal main As AudioBot.frmMain, ByVal fileName As String, ByVal key As String) As Object
